@@ -1,0 +1,40 @@
+'Starts the harness as My.Application does, on a thread of its own, once for all the tests, on the
+'tests' sensors file; the tests work on the form through Invoke.
+Public Class HarnessFixture
+
+    Friend ReadOnly Form As RgrTest_Tabbed
+
+    Public Sub New()
+        Environment.SetEnvironmentVariable("LB_SENSORS", IO.Path.Combine(AppContext.BaseDirectory, "sensors.txt"))
+        Dim ui As New Thread(Sub() GetType(RgrTest_Tabbed).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        Do Until Form IsNot Nothing AndAlso Form.IsHandleCreated
+            Thread.Sleep(100)
+            Try
+                Form = Application.OpenForms.OfType(Of RgrTest_Tabbed)().FirstOrDefault()
+            Catch ex As InvalidOperationException 'the collection changed while it was read
+            End Try
+        Loop
+    End Sub
+
+    Friend Function Ui(Of T)(ByVal work As Func(Of T)) As T
+        Return CType(Form.Invoke(work), T)
+    End Function
+
+    'Selects the button's tab, clicks the button and reads the result control.
+    Friend Function Press(ByVal button As Button, ByVal result As Control) As String
+        Return Ui(Function()
+                      If TypeOf button.Parent Is TabPage Then Form.tabMain.SelectedTab = CType(button.Parent, TabPage)
+                      button.PerformClick()
+                      Return result.Text
+                  End Function)
+    End Function
+
+End Class
+
+<CollectionDefinition("Harness")>
+Public Class HarnessCollection
+    Implements ICollectionFixture(Of HarnessFixture)
+End Class

@@ -908,4 +908,53 @@ Partial Public Class RgrTest_Tabbed
         InitializeComponentPart4()
     End Sub
 
+    'Shows a driver's answer: that the call failed and its code, else the value read (or, for a Set, the code).
+    Private Function Rslt(ByVal rc As Integer, Optional ByVal value As Object = Nothing) As String
+        If rc < 0 Then Return "Failed (" & rc & ")"
+        If value Is Nothing Then Return rc.ToString
+        Return value.ToString
+    End Function
+
+    Private Sub btnLB_SensorCount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SensorCount.Click
+        lblLB_SensorCount.Text = Rslt(LB_SensorCnt())
+    End Sub
+
+    Private Sub btnLB_SensorList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SensorList.Click
+        Dim list As New StringBuilder(4096)
+        Dim rc As Integer = LB_SensorList(list, list.Capacity)
+        lstLB_SensorList.Items.Clear()
+        If rc < 0 Then lstLB_SensorList.Items.Add(Rslt(rc))
+        For Each row As String In list.ToString.Split(New Char() {ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+            Dim field() As String = row.Split(" "c)
+            lstLB_SensorList.Items.Add(String.Format("{0,-7}{1,-9}{2}", field(0), field(1), field(2)))
+        Next
+    End Sub
+
+    Private Sub lstLB_SensorList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstLB_SensorList.SelectedIndexChanged
+        If Not chkAutoFill.Checked OrElse lstLB_SensorList.SelectedItem Is Nothing Then Exit Sub
+        Dim field() As String = lstLB_SensorList.SelectedItem.ToString.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+        If field.Length < 3 Then Exit Sub
+        udIndex.Value = field(0)
+        udAddress.Value = field(1)
+        txtSerNo.Text = field(2)
+        Dim model As New StringBuilder(256), options As New StringBuilder(256)
+        lblCurrMN.Text = Rslt(LB_GetModelNumber_SN(txtSerNo.Text, model, model.Capacity), model)
+        lstOptions.Items.Clear()
+        If LB_GetOptions_SN(txtSerNo.Text, options, options.Capacity) >= 0 Then
+            lstOptions.Items.AddRange(options.ToString.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries))
+        End If
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        txtSerNo.Text = ""
+        udIndex.Value = udIndex.Minimum
+        udAddress.Value = udAddress.Minimum
+        lblCurrMN.Text = "-"
+        lstOptions.Items.Clear()
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click, btnCloseAll.Click
+        Me.Close()
+    End Sub
+
 End Class

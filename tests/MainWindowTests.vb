@@ -13,4 +13,48 @@ Public Class MainWindowTests
         Assert.Equal("Power Meter Test Harness VB.NET: Path & Socket | Index && Address Functions | Init, CW && Pulse Mod | Meas Criteria & Offsets | Limits | Triggering | Ext Avg & Max Hold | Store, Recall & Misc", tabs)
     End Sub
 
+    <Fact>
+    Public Sub CountsTheSensors()
+        Assert.Equal("3", H.Press(H.Form.btnLB_SensorCount, H.Form.lblLB_SensorCount))
+    End Sub
+
+    <Fact>
+    Public Sub ListsIndexAddressAndSerialNumberInColumns()
+        Dim rows As String() = H.Ui(Function()
+                                        H.Form.btnLB_SensorList.PerformClick()
+                                        Return H.Form.lstLB_SensorList.Items.Cast(Of String)().ToArray()
+                                    End Function)
+        Assert.Equal({"1      1        500001", "2      2        500002", "3      3        500003"}, rows)
+    End Sub
+
+    'Selects a row of the sensor list with auto fill checked or not; gives what the Current Device group shows.
+    Private Function SelectRow(ByVal row As Integer, ByVal autoFill As Boolean) As String
+        Return H.Ui(Function()
+                        Dim f As RgrTest_Tabbed = H.Form
+                        f.btnLB_SensorList.PerformClick()
+                        f.btnClear.PerformClick()
+                        f.chkAutoFill.Checked = autoFill
+                        f.lstLB_SensorList.SelectedIndex = row
+                        f.chkAutoFill.Checked = True
+                        Return String.Join(" ", f.txtSerNo.Text, f.udIndex.Value, f.udAddress.Value, f.lblCurrMN.Text, String.Join(",", f.lstOptions.Items.Cast(Of String)()))
+                    End Function)
+    End Function
+
+    <Fact>
+    Public Sub SelectingARowFillsTheCurrentDeviceOnlyWithAutoFill()
+        Assert.Equal("500001 1 1 PS-6G PULSE,BURST", SelectRow(0, True))
+        Assert.Equal("500003 3 3 PS-6G-CW ", SelectRow(2, True))
+        Assert.Equal(" -1 -1 - ", SelectRow(1, False))
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheCurrentDevice()
+        SelectRow(1, True)
+        Dim group As String = H.Ui(Function()
+                                       H.Form.btnClear.PerformClick()
+                                       Return String.Join(" ", H.Form.txtSerNo.Text, H.Form.udIndex.Value, H.Form.udAddress.Value, H.Form.lblCurrMN.Text, H.Form.lstOptions.Items.Count)
+                                   End Function)
+        Assert.Equal(" -1 -1 - 0", group)
+    End Sub
+
 End Class

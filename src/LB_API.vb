@@ -45,4 +45,28 @@ Module LB_API
     Declare Function LB_GetOptions_SN Lib "LB_API.dll" (ByVal serNo As String, ByVal options As StringBuilder, ByVal size As Integer) As Integer
     Declare Function LB_GetModelNumber_SN Lib "LB_API.dll" (ByVal serNo As String, ByVal model As StringBuilder, ByVal size As Integer) As Integer
 
+    'Index & Address Functions
+    Declare Function LB_DriverVersion Lib "LB_API.dll" (ByVal version As StringBuilder, ByVal size As Integer) As Integer
+    Declare Function LB_GetFirmwareVersion Lib "LB_API.dll" (ByVal addr As Integer, ByVal version As StringBuilder, ByVal size As Integer) As Integer
+    Declare Function LB_GetSerNo_Addr Lib "LB_API.dll" (ByVal addr As Integer, ByVal serNo As StringBuilder, ByVal size As Integer) As Integer
+    Declare Function LB_GetSerNo_Idx Lib "LB_API.dll" (ByVal idx As Integer, ByVal serNo As StringBuilder, ByVal size As Integer) As Integer
+    Declare Function LB_IsSensorConnected_Addr Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+    Declare Function LB_IsSensorConnected_SN Lib "LB_API.dll" (ByVal serNo As String) As Integer
+    Declare Function LB_GetModelNumber_Idx Lib "LB_API.dll" (ByVal idx As Integer, ByVal model As StringBuilder, ByVal size As Integer) As Integer
+    Declare Function LB_GetModelNumber_Addr Lib "LB_API.dll" (ByVal addr As Integer, ByVal model As StringBuilder, ByVal size As Integer) As Integer
+    Declare Function LB_GetCalDueDate Lib "LB_API.dll" (ByVal addr As Integer, ByRef month As Integer, ByRef day As Integer, ByRef year As Integer) As Integer
+    Declare Function LB_SetCalDueDate Lib "LB_API.dll" (ByVal addr As Integer, ByVal month As Integer, ByVal day As Integer, ByVal year As Integer) As Integer
+    Declare Function LB_BlinkLED_SN Lib "LB_API.dll" (ByVal serNo As String) As Integer
+    Declare Function LB_BlinkLED_Addr Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+    Declare Function LB_BlinkLED_Idx Lib "LB_API.dll" (ByVal idx As Integer) As Integer
+    Declare Function LB_GetIndex_SN Lib "LB_API.dll" (ByVal serNo As String, ByRef idx As Integer) As Integer
+    Declare Function LB_GetIndex_Addr Lib "LB_API.dll" (ByVal addr As Integer, ByRef idx As Integer) As Integer
+    Declare Function LB_GetAddress_Idx Lib "LB_API.dll" (ByVal idx As Integer, ByRef addr As Integer) As Integer
+    Declare Function LB_GetAddress_SN Lib "LB_API.dll" (ByVal serNo As String, ByRef addr As Integer) As Integer
+    Declare Function LB_SetAddress_SN Lib "LB_API.dll" (ByVal serNo As String, ByVal newAddr As Integer) As Integer
+    Declare Function LB_SetAddress_Idx Lib "LB_API.dll" (ByVal idx As Integer, ByVal newAddr As Integer) As Integer
+    Declare Function LB_ChangeAddress Lib "LB_API.dll" (ByVal addr As Integer, ByVal newAddr As Integer) As Integer
+    Declare Function LB_WillAddressConflict Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+    Declare Function LB_AddressConflictExists Lib "LB_API.dll" () As Integer
+
 End Module

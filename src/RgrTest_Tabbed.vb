@@ -915,6 +915,16 @@ Partial Public Class RgrTest_Tabbed
         Return value.ToString
     End Function
 
+    'Shows a text that the driver writes into the StringBuilder it is given.
+    Private Function TextRslt(ByVal read As Func(Of StringBuilder, Integer)) As String
+        Dim text As New StringBuilder(256)
+        Return Rslt(read(text), text)
+    End Function
+
+    Private Function YesNo(ByVal rc As Integer) As String
+        Return Rslt(rc, If(rc > 0, "Yes", "No"))
+    End Function
+
     Private Sub btnLB_SensorCount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SensorCount.Click
         lblLB_SensorCount.Text = Rslt(LB_SensorCnt())
     End Sub
@@ -937,8 +947,8 @@ Partial Public Class RgrTest_Tabbed
         udIndex.Value = field(0)
         udAddress.Value = field(1)
         txtSerNo.Text = field(2)
-        Dim model As New StringBuilder(256), options As New StringBuilder(256)
-        lblCurrMN.Text = Rslt(LB_GetModelNumber_SN(txtSerNo.Text, model, model.Capacity), model)
+        Dim options As New StringBuilder(256)
+        lblCurrMN.Text = TextRslt(Function(model) LB_GetModelNumber_SN(txtSerNo.Text, model, model.Capacity))
         lstOptions.Items.Clear()
         If LB_GetOptions_SN(txtSerNo.Text, options, options.Capacity) >= 0 Then
             lstOptions.Items.AddRange(options.ToString.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries))
@@ -955,6 +965,107 @@ Partial Public Class RgrTest_Tabbed
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click, btnCloseAll.Click
         Me.Close()
+    End Sub
+
+    'Index & Address Functions
+
+    Private Sub btnLB_DriverVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_DriverVersion.Click
+        lblLB_DriverVersion.Text = TextRslt(Function(version) LB_DriverVersion(version, version.Capacity))
+    End Sub
+
+    Private Sub btnLB_GetFirmwareVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetFirmwareVersion.Click
+        lblVersion.Text = TextRslt(Function(version) LB_GetFirmwareVersion(udAddress.Value, version, version.Capacity))
+    End Sub
+
+    Private Sub btnLB_GetSerNo_Addr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetSerNo_Addr.Click
+        lblLB_GetSerNo_Addr.Text = TextRslt(Function(serNo) LB_GetSerNo_Addr(udAddress.Value, serNo, serNo.Capacity))
+    End Sub
+
+    Private Sub btnLB_GetSerNo_Idx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetSerNo_Idx.Click
+        lblLB_GetSerNo_Idx.Text = TextRslt(Function(serNo) LB_GetSerNo_Idx(udIndex.Value, serNo, serNo.Capacity))
+    End Sub
+
+    Private Sub btnLB_IsSensorConnected_Addr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_IsSensorConnected_Addr.Click
+        lblLB_IsSensorConnected_Addr.Text = YesNo(LB_IsSensorConnected_Addr(udLB_IsSensorConnected_Addr.Value))
+    End Sub
+
+    Private Sub btnLB_IsSensorConnected_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_IsSensorConnected_SN.Click
+        lblLB_IsSensorConnected_SN.Text = YesNo(LB_IsSensorConnected_SN(txtLB_IsSensorConnected_SN.Text))
+    End Sub
+
+    Private Sub btnLB_GetModelNumber_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetModelNumber_SN.Click
+        lblLB_GetModelNumber_SN.Text = TextRslt(Function(model) LB_GetModelNumber_SN(txtSerNo.Text, model, model.Capacity))
+    End Sub
+
+    Private Sub btnLB_GetModelNumber_Idx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetModelNumber_Idx.Click
+        lblLB_GetModelNumber_Idx.Text = TextRslt(Function(model) LB_GetModelNumber_Idx(udIndex.Value, model, model.Capacity))
+    End Sub
+
+    Private Sub btnLB_GetModelNumber_Addr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetModelNumber_Addr.Click
+        lblLB_GetModelNumber_Addr.Text = TextRslt(Function(model) LB_GetModelNumber_Addr(udAddress.Value, model, model.Capacity))
+    End Sub
+
+    Private Sub btnLB_GetCalDueDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetCalDueDate.Click
+        Dim month, day, year As Integer
+        Dim rc As Integer = LB_GetCalDueDate(udAddress.Value, month, day, year)
+        lblLB_GetCalDueDate.Text = Rslt(rc, Format(DateSerial(year, month, day), "MM/dd/yy"))
+    End Sub
+
+    Private Sub btnLB_SetCalDueDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetCalDueDate.Click
+        Dim due As Date = dtLB_SetCalDueDate.Value
+        lblLB_SetCalDueDate.Text = Rslt(LB_SetCalDueDate(udAddress.Value, due.Month, due.Day, due.Year))
+    End Sub
+
+    Private Sub btnLB_BlinkLED_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_BlinkLED_SN.Click
+        lblLB_BlinkLED_SN.Text = Rslt(LB_BlinkLED_SN(txtSerNo.Text))
+    End Sub
+
+    Private Sub btnLB_BlinkLED_Addr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_BlinkLED_Addr.Click
+        lblLB_BlinkLED_Addr.Text = Rslt(LB_BlinkLED_Addr(udAddress.Value))
+    End Sub
+
+    Private Sub btnLB_BlinkLED_Idx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_BlinkLED_Idx.Click
+        lblLB_BlinkLED_Idx.Text = Rslt(LB_BlinkLED_Idx(udIndex.Value))
+    End Sub
+
+    Private Sub btnLB_GetIndex_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetIndex_SN.Click
+        Dim idx As Integer
+        lblLB_GetIndex_SN.Text = Rslt(LB_GetIndex_SN(txtSerNo.Text, idx), idx)
+    End Sub
+
+    Private Sub btnLB_GetIndex_Addr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetIndex_Addr.Click
+        Dim idx As Integer
+        lblLB_GetIndex_Addr.Text = Rslt(LB_GetIndex_Addr(udAddress.Value, idx), idx)
+    End Sub
+
+    Private Sub btnLB_GetAddress_Idx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetAddress_Idx.Click
+        Dim addr As Integer
+        lblLB_GetAddress_Idx.Text = Rslt(LB_GetAddress_Idx(udIndex.Value, addr), addr)
+    End Sub
+
+    Private Sub btnLB_GetAddress_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetAddress_SN.Click
+        Dim addr As Integer
+        lblLB_GetAddress_SN.Text = Rslt(LB_GetAddress_SN(txtSerNo.Text, addr), addr)
+    End Sub
+
+    Private Sub btnLB_SetAddress_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetAddress_SN.Click
+        lblLB_SetAddress_SN.Text = Rslt(LB_SetAddress_SN(txtSerNo.Text, udLB_SetAddress_SN_Addr.Value))
+    End Sub
+
+    Private Sub btnLB_SetAddress_Idx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetAddress_Idx.Click
+        lblLB_SetAddress_Idx.Text = Rslt(LB_SetAddress_Idx(udIndex.Value, udLB_SetAddress_Idx_Address.Value))
+    End Sub
+
+    Private Sub btnLB_ChangeAddress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_ChangeAddress.Click
+        lblLB_ChangeAddress.Text = Rslt(LB_ChangeAddress(udAddress.Value, udLB_ChangeAddress_NewAddress.Value))
+    End Sub
+
+    Private Sub btnLB_WillAddressConflict_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_WillAddressConflict.Click
+        lblLB_WillAddressConflict.Text = YesNo(LB_WillAddressConflict(udLB_WillAddressConflict.Value))
+    End Sub
+
+    Private Sub btnLB_AddressConflictExists_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_AddressConflictExists.Click
+        lblLB_AddressConflictExists.Text = YesNo(LB_AddressConflictExists())
     End Sub
 
 End Class

@@ -23,9 +23,14 @@ Public Class HarnessFixture
         Return CType(Form.Invoke(work), T)
     End Function
 
-    'Selects the button's tab, clicks the button and reads the result control.
-    Friend Function Press(ByVal button As Button, ByVal result As Control) As String
+    Friend Sub Ui(ByVal work As Action)
+        Form.Invoke(work)
+    End Sub
+
+    'Sets the inputs, selects the button's tab, clicks the button and reads the result control.
+    Friend Function Press(ByVal button As Button, ByVal result As Control, Optional ByVal inputs As Action = Nothing) As String
         Return Ui(Function()
+                      If inputs IsNot Nothing Then inputs()
                       If TypeOf button.Parent Is TabPage Then Form.tabMain.SelectedTab = CType(button.Parent, TabPage)
                       button.PerformClick()
                       Return result.Text

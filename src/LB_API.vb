@@ -69,4 +69,18 @@ Module LB_API
     Declare Function LB_WillAddressConflict Lib "LB_API.dll" (ByVal addr As Integer) As Integer
     Declare Function LB_AddressConflictExists Lib "LB_API.dll" () As Integer
 
+    'Init, CW & Pulse Mod
+    Declare Function LB_InitializeSensor_SN Lib "LB_API.dll" (ByVal serNo As String) As Integer
+    Declare Function LB_InitializeSensor_Addr Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+    Declare Function LB_InitializeSensor_Idx Lib "LB_API.dll" (ByVal idx As Integer) As Integer
+    Declare Function LB_MeasureCW Lib "LB_API.dll" (ByVal addr As Integer, ByRef power As Double) As Integer
+    Declare Function LB_MeasurePulse Lib "LB_API.dll" (ByVal addr As Integer, ByRef pulse As Double, ByRef peak As Double, ByRef average As Double, ByRef dutyCycle As Double) As Integer
+    Declare Function LB_MeasureBurst_DBM Lib "LB_API.dll" (ByVal addr As Integer, ByVal delay As Integer, ByVal time As Integer, ByVal externalTrigger As Boolean, ByRef peak As Double, ByRef average As Double, ByRef minimum As Double) As Integer
+    Declare Function LB_SetFrequency Lib "LB_API.dll" (ByVal addr As Integer, ByVal frequency As Double) As Integer
+    Declare Function LB_GetFrequency Lib "LB_API.dll" (ByVal addr As Integer, ByRef frequency As Double) As Integer
+    Declare Function LB_SetAverages Lib "LB_API.dll" (ByVal addr As Integer, ByVal averages As Integer) As Integer
+    Declare Function LB_GetAverages Lib "LB_API.dll" (ByVal addr As Integer, ByRef averages As Integer) As Integer
+    Declare Function LB_SetMeasurementPowerUnits Lib "LB_API.dll" (ByVal addr As Integer, ByVal units As MEAS_UNITS) As Integer
+    Declare Function LB_GetMeasurementPowerUnits Lib "LB_API.dll" (ByVal addr As Integer, ByRef units As MEAS_UNITS) As Integer
+
 End Module

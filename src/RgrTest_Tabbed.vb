@@ -1068,4 +1068,74 @@ Partial Public Class RgrTest_Tabbed
         lblLB_AddressConflictExists.Text = YesNo(LB_AddressConflictExists())
     End Sub
 
+    'Init, CW & Pulse Mod
+
+    Private Sub btnLB_InitializeSensor_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_InitializeSensor_SN.Click
+        lblLB_InitializeSensor_SN.Text = Rslt(LB_InitializeSensor_SN(txtSerNo.Text))
+    End Sub
+
+    Private Sub btnLB_InitializeSensor_Addr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_InitializeSensor_Addr.Click
+        lblLB_InitializeSensor_Addr.Text = Rslt(LB_InitializeSensor_Addr(udAddress.Value))
+    End Sub
+
+    Private Sub btnLB_InitializeSensor_Idx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_InitializeSensor_Idx.Click
+        lblLB_InitializeSensor_Idx.Text = Rslt(LB_InitializeSensor_Idx(udIndex.Value))
+    End Sub
+
+    'A click measures once; with "Cont" checked it starts tmrCW, whose ticks measure again until "Cont" is unchecked.
+    Private Sub btnLB_MeasureCW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_MeasureCW.Click, tmrCW.Tick
+        tmrCW.Enabled = cbLB_MeasureCW.Checked
+        If sender Is tmrCW AndAlso Not tmrCW.Enabled Then Exit Sub
+        Dim power As Double
+        lblLB_MeasureCW.Text = Rslt(LB_MeasureCW(udAddress.Value, power), power.ToString("G6"))
+    End Sub
+
+    Private Sub btnLB_MeasurePulse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_MeasurePulse.Click, tmrPulse.Tick
+        tmrPulse.Enabled = cbLB_MeasurePulse.Checked
+        If sender Is tmrPulse AndAlso Not tmrPulse.Enabled Then Exit Sub
+        Dim pulse, peak, average, dutyCycle As Double
+        Dim rc As Integer = LB_MeasurePulse(udAddress.Value, pulse, peak, average, dutyCycle)
+        lblLB_MeasurePulse.Text = Rslt(rc, "Pulse: " & pulse.ToString("G6") & vbCrLf & "Peak: " & peak.ToString("G6") & vbCrLf & _
+            "Average: " & average.ToString("G6") & vbCrLf & "Duty Cycle: " & dutyCycle.ToString("G6") & " %")
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim peak, average, minimum As Double
+        Dim rc As Integer = LB_MeasureBurst_DBM(udAddress.Value, udBurstDelay.Value, udBurstTime.Value, chkBurstTrigExt.Checked, peak, average, minimum)
+        lblBurstPeak.Text = Rslt(rc, peak.ToString("G6"))
+        lblBurstAvg.Text = Rslt(rc, average.ToString("G6"))
+        lblBurstMin.Text = Rslt(rc, minimum.ToString("G6"))
+    End Sub
+
+    Private Sub btnLB_SetFrequency_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetFrequency.Click
+        lblLB_SetFrequency.Text = Rslt(LB_SetFrequency(udAddress.Value, Val(txtLB_SetFrequency.Text)))
+    End Sub
+
+    Private Sub btnLB_GetFrequency_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetFrequency.Click
+        Dim frequency As Double
+        Dim rc As Integer = LB_GetFrequency(udAddress.Value, frequency)
+        txtLB_GetFrequency.Text = Rslt(rc, frequency)
+        lblLB_GetFrequency.Text = Rslt(rc)
+    End Sub
+
+    Private Sub btnLB_SetAverages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetAverages.Click
+        lblLB_SetAverages.Text = Rslt(LB_SetAverages(udAddress.Value, Val(txtLB_SetAverages.Text)))
+    End Sub
+
+    Private Sub btnLB_GetAverages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetAverages.Click
+        Dim averages As Integer
+        Dim rc As Integer = LB_GetAverages(udAddress.Value, averages)
+        txtLB_GetAverages.Text = Rslt(rc, averages)
+        lblLB_GetAverages.Text = Rslt(rc)
+    End Sub
+
+    Private Sub btnLB_SetMeasurementPowerUnits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetMeasurementPowerUnits.Click
+        lblLB_SetMeasurementPowerUnits.Text = Rslt(LB_SetMeasurementPowerUnits(udAddress.Value, cboLB_SetMeasurementPowerUnits.SelectedIndex))
+    End Sub
+
+    Private Sub btnLB_GetMeasurementPowerUnits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetMeasurementPowerUnits.Click
+        Dim units As MEAS_UNITS
+        lblLB_GetMeasurementPowerUnits.Text = Rslt(LB_GetMeasurementPowerUnits(udAddress.Value, units), cboLB_SetMeasurementPowerUnits.Items(units))
+    End Sub
+
 End Class

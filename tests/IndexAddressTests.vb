@@ -48,7 +48,7 @@ Public Class IndexAddressTests
         Assert.Equal("0", H.Press(F.btnLB_BlinkLED_SN, F.lblLB_BlinkLED_SN, Sub() F.txtSerNo.Text = "500001"))
         Assert.Equal("0", H.Press(F.btnLB_BlinkLED_Addr, F.lblLB_BlinkLED_Addr, Sub() F.udAddress.Value = 2))
         Assert.Equal("0", H.Press(F.btnLB_BlinkLED_Idx, F.lblLB_BlinkLED_Idx, Sub() F.udIndex.Value = 3))
-        Assert.Equal("Failed (-1)", H.Press(F.btnLB_BlinkLED_Idx, F.lblLB_BlinkLED_Idx, Sub() F.udIndex.Value = 4))
+        Assert.Equal("Failed (-1)", H.Press(F.btnLB_BlinkLED_Idx, F.lblLB_BlinkLED_Idx, Sub() F.udIndex.Value = 7))
     End Sub
 
     <Fact>

@@ -15,7 +15,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub CountsTheSensors()
-        Assert.Equal("3", H.Press(H.Form.btnLB_SensorCount, H.Form.lblLB_SensorCount))
+        Assert.Equal("6", H.Press(H.Form.btnLB_SensorCount, H.Form.lblLB_SensorCount))
     End Sub
 
     <Fact>
@@ -24,7 +24,7 @@ Public Class MainWindowTests
                                         H.Form.btnLB_SensorList.PerformClick()
                                         Return H.Form.lstLB_SensorList.Items.Cast(Of String)().ToArray()
                                     End Function)
-        Assert.Equal({"1      1        500001", "2      2        500002", "3      3        500003"}, rows)
+        Assert.Equal({"1      1        500001", "2      2        500002", "3      3        500003", "4      4        500004", "5      5        500005", "6      6        500006"}, rows)
     End Sub
 
     'Selects a row of the sensor list with auto fill checked or not; gives what the Current Device group shows.

@@ -83,4 +83,30 @@ Module LB_API
     Declare Function LB_SetMeasurementPowerUnits Lib "LB_API.dll" (ByVal addr As Integer, ByVal units As MEAS_UNITS) As Integer
     Declare Function LB_GetMeasurementPowerUnits Lib "LB_API.dll" (ByVal addr As Integer, ByRef units As MEAS_UNITS) As Integer
 
+    'Meas Criteria & Offsets
+    Declare Function LB_Set75OhmsEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_Get75OhmsEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_SetResponseEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetResponseEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_GetResponse Lib "LB_API.dll" (ByVal addr As Integer, ByVal frequencies() As Double, ByVal corrections() As Double, ByVal size As Integer, ByRef count As Integer) As Integer
+    Declare Function LB_SetResponse Lib "LB_API.dll" (ByVal addr As Integer, ByVal frequencies() As Double, ByVal corrections() As Double, ByVal count As Integer) As Integer
+    Declare Function LB_GetPulseReference Lib "LB_API.dll" (ByVal addr As Integer, ByRef lower As Double, ByRef middle As Double, ByRef upper As Double) As Integer
+    Declare Function LB_SetPulseReference Lib "LB_API.dll" (ByVal addr As Integer, ByVal lower As Double, ByVal middle As Double, ByVal upper As Double) As Integer
+    Declare Function LB_SetCWReference Lib "LB_API.dll" (ByVal addr As Integer, ByVal reference As Double) As Integer
+    Declare Function LB_GetCWReference Lib "LB_API.dll" (ByVal addr As Integer, ByRef reference As Double) As Integer
+    Declare Function LB_SetOffset Lib "LB_API.dll" (ByVal addr As Integer, ByVal offset As Double) As Integer
+    Declare Function LB_GetOffset Lib "LB_API.dll" (ByVal addr As Integer, ByRef offset As Double) As Integer
+    Declare Function LB_SetOffsetEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetOffsetEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_SetDutyCyclePerCent Lib "LB_API.dll" (ByVal addr As Integer, ByVal dutyCycle As Double) As Integer
+    Declare Function LB_GetDutyCyclePerCent Lib "LB_API.dll" (ByVal addr As Integer, ByRef dutyCycle As Double) As Integer
+    Declare Function LB_SetDutyCycleEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetDutyCycleEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_SetPulseCriteria Lib "LB_API.dll" (ByVal addr As Integer, ByVal criteria As Double) As Integer
+    Declare Function LB_GetPulseCriteria Lib "LB_API.dll" (ByVal addr As Integer, ByRef criteria As Double) As Integer
+    Declare Function LB_SetAutoPulseEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetAutoPulseEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_SetAntiAliasing Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetAntiAliasing Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+
 End Module

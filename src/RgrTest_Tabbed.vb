@@ -1138,4 +1138,136 @@ Partial Public Class RgrTest_Tabbed
         lblLB_GetMeasurementPowerUnits.Text = Rslt(LB_GetMeasurementPowerUnits(udAddress.Value, units), cboLB_SetMeasurementPowerUnits.Items(units))
     End Sub
 
+
+    'Meas Criteria & Offsets
+
+    Private Sub btnLB_Set75OhmsEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_Set75OhmsEnabled.Click
+        lblLB_Set75OhmsEnabled.Text = Rslt(LB_Set75OhmsEnabled(udAddress.Value, cboLB_Set75OhmsEnabled.SelectedIndex))
+    End Sub
+
+    Private Sub btnLB_Get75OhmsEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_Get75OhmsEnabled.Click
+        Dim st As STATE
+        lblLB_Get75OhmsEnabled.Text = Rslt(LB_Get75OhmsEnabled(udAddress.Value, st), cboLB_Set75OhmsEnabled.Items(st))
+    End Sub
+
+    Private Sub btnLB_SetResponseEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetResponseEnabled.Click
+        lblLB_SetResponseEnabled.Text = Rslt(LB_SetResponseEnabled(udAddress.Value, cboLB_SetResponseEnabled.SelectedIndex))
+    End Sub
+
+    Private Sub btnLB_GetResponseEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetResponseEnabled.Click
+        Dim st As STATE
+        lblLB_GetResponseEnabled.Text = Rslt(LB_GetResponseEnabled(udAddress.Value, st), cboLB_SetResponseEnabled.Items(st))
+    End Sub
+
+    'Opens the sensor's frequency response in an InputBox, "frequency (Hz), correction (dB)" pairs separated by
+    '"; ", and sets the table as edited on OK.
+    Private Sub btnLB_SetResponse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetResponse.Click
+        Dim frequencies(15), corrections(15) As Double, count As Integer
+        Dim rc As Integer = LB_GetResponse(udAddress.Value, frequencies, corrections, frequencies.Length, count)
+        If rc < 0 Then
+            lblLB_SetResponse.Text = Rslt(rc)
+            Exit Sub
+        End If
+        Dim pairs As New List(Of String)
+        For i As Integer = 0 To count - 1
+            pairs.Add(frequencies(i) & ", " & corrections(i))
+        Next
+        Dim table As String = InputBox("Frequency (Hz), correction (dB); ...", "LB_Get(Set)Response", String.Join("; ", pairs))
+        If table = "" Then Exit Sub
+        Dim rows() As String = table.Split(";"c)
+        ReDim frequencies(rows.Length - 1), corrections(rows.Length - 1)
+        For i As Integer = 0 To rows.Length - 1
+            Dim pair() As String = (rows(i) & ",").Split(","c)
+            frequencies(i) = Val(pair(0))
+            corrections(i) = Val(pair(1))
+        Next
+        lblLB_SetResponse.Text = Rslt(LB_SetResponse(udAddress.Value, frequencies, corrections, rows.Length))
+    End Sub
+
+    'Opens the sensor's pulse reference levels in an InputBox, "lower, middle, upper" in percent, and sets them on OK.
+    Private Sub btnLB_SetPulseReference_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetPulseReference.Click
+        Dim lower, middle, upper As Double
+        Dim rc As Integer = LB_GetPulseReference(udAddress.Value, lower, middle, upper)
+        If rc < 0 Then
+            lblLB_SetPulseReference.Text = Rslt(rc)
+            Exit Sub
+        End If
+        Dim levels As String = InputBox("Lower, middle, upper (%)", "LB_Get(Set)PulseReference", lower & ", " & middle & ", " & upper)
+        If levels = "" Then Exit Sub
+        Dim level() As String = (levels & ",,").Split(","c)
+        lblLB_SetPulseReference.Text = Rslt(LB_SetPulseReference(udAddress.Value, Val(level(0)), Val(level(1)), Val(level(2))))
+    End Sub
+
+    Private Sub btnLB_SetCWReference_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetCWReference.Click
+        lblLB_SetCWReference.Text = Rslt(LB_SetCWReference(udAddress.Value, udLB_SetCWReference.Value))
+    End Sub
+
+    Private Sub btnLB_GetCWReference_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetCWReference.Click
+        Dim reference As Double
+        lblLB_GetCWReference.Text = Rslt(LB_GetCWReference(udAddress.Value, reference), reference)
+    End Sub
+
+    Private Sub btnLB_SetOffset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetOffset.Click
+        lblLB_SetOffset.Text = Rslt(LB_SetOffset(udAddress.Value, udLB_SetOffset.Value))
+    End Sub
+
+    Private Sub btnLB_GetOffset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetOffset.Click
+        Dim offset As Double
+        lblLB_GetOffset.Text = Rslt(LB_GetOffset(udAddress.Value, offset), offset)
+    End Sub
+
+    Private Sub btnLB_SetOffsetEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetOffsetEnabled.Click
+        lblLB_SetOffsetEnabled.Text = Rslt(LB_SetOffsetEnabled(udAddress.Value, cboLB_SetOffsetEnabled.SelectedIndex))
+    End Sub
+
+    Private Sub btnLB_GetOffsetEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetOffsetEnabled.Click
+        Dim st As STATE
+        lblLB_GetOffsetEnabled.Text = Rslt(LB_GetOffsetEnabled(udAddress.Value, st), cboLB_SetOffsetEnabled.Items(st))
+    End Sub
+
+    Private Sub btnSetDutyCyclePerCent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetDutyCyclePerCent.Click
+        lblSetDutyCyclePerCent.Text = Rslt(LB_SetDutyCyclePerCent(udAddress.Value, udSetDutyCyclePerCent.Value))
+    End Sub
+
+    Private Sub btnGetDutyCyclePerCent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetDutyCyclePerCent.Click
+        Dim dutyCycle As Double
+        lblGetDutyCyclePerCent.Text = Rslt(LB_GetDutyCyclePerCent(udAddress.Value, dutyCycle), dutyCycle)
+    End Sub
+
+    Private Sub btnSetDutyCycleEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetDutyCycleEnabled.Click
+        lblSetDutyCycleEnabled.Text = Rslt(LB_SetDutyCycleEnabled(udAddress.Value, cboSetDutyCycleEnabled.SelectedIndex))
+    End Sub
+
+    Private Sub btnGetDutyCycleEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetDutyCycleEnabled.Click
+        Dim st As STATE
+        lblGetDutyCycleEnabled.Text = Rslt(LB_GetDutyCycleEnabled(udAddress.Value, st), cboSetDutyCycleEnabled.Items(st))
+    End Sub
+
+    Private Sub btnLB_SetPulseCriteria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetPulseCriteria.Click
+        lblLB_SetPulseCriteria.Text = Rslt(LB_SetPulseCriteria(udAddress.Value, udLB_SetPulseCriteria.Value))
+    End Sub
+
+    Private Sub btnLB_GetPulseCriteria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetPulseCriteria.Click
+        Dim criteria As Double
+        lblLB_GetPulseCriteria.Text = Rslt(LB_GetPulseCriteria(udAddress.Value, criteria), criteria)
+    End Sub
+
+    Private Sub btnSetAutoPulseEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetAutoPulseEnabled.Click
+        lblSetAutoPulseEnabled.Text = Rslt(LB_SetAutoPulseEnabled(udAddress.Value, cboSetAutoPulseEnabled.SelectedIndex))
+    End Sub
+
+    Private Sub btnGetAutoPulseEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetAutoPulseEnabled.Click
+        Dim st As STATE
+        lblGetAutoPulseEnabled.Text = Rslt(LB_GetAutoPulseEnabled(udAddress.Value, st), cboSetAutoPulseEnabled.Items(st))
+    End Sub
+
+    Private Sub btnLB_SetAntiAliasing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetAntiAliasing.Click
+        lblLB_SetAntiAliasing.Text = Rslt(LB_SetAntiAliasing(udAddress.Value, cboLB_SetAntiAliasing.SelectedIndex))
+    End Sub
+
+    Private Sub btnLB_GetAntiAliasing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetAntiAliasing.Click
+        Dim st As STATE
+        lblLB_GetAntiAliasing.Text = Rslt(LB_GetAntiAliasing(udAddress.Value, st), cboLB_SetAntiAliasing.Items(st))
+    End Sub
+
 End Class

@@ -37,6 +37,32 @@ Public Class HarnessFixture
                   End Function)
     End Function
 
+    'Clicks a button that opens a modal InputBox or MsgBox and answers it from a timer on the form's thread: an
+    'InputBox gets the reply typed and OK, or Cancel where the reply is Nothing. Gives what the dialog showed: the
+    'InputBox's text, or the MsgBox's message (which Mono's message box keeps in its field msgbox_text).
+    Friend Function Answer(ByVal button As Button, ByVal reply As String, Optional ByVal inputs As Action = Nothing) As String
+        Dim shown As String = Nothing
+        Dim timer As System.Windows.Forms.Timer = Ui(Function() New System.Windows.Forms.Timer With {.Interval = 100})
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot Form)
+                                   If dialog Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   Dim box As TextBox = dialog.Controls.OfType(Of TextBox)().FirstOrDefault()
+                                   If box Is Nothing Then
+                                       shown = CStr(dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog))
+                                       dialog.Close()
+                                       Exit Sub
+                                   End If
+                                   shown = box.Text
+                                   If reply IsNot Nothing Then box.Text = reply
+                                   dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = If(reply Is Nothing, "Cancel", "OK")).PerformClick()
+                               End Sub
+        Ui(Sub() timer.Start())
+        Press(button, button, inputs)
+        Ui(Sub() timer.Dispose())
+        Return shown
+    End Function
+
 End Class
 
 <CollectionDefinition("Harness")>

@@ -74,7 +74,9 @@ Module LB_API
     Declare Function LB_InitializeSensor_Addr Lib "LB_API.dll" (ByVal addr As Integer) As Integer
     Declare Function LB_InitializeSensor_Idx Lib "LB_API.dll" (ByVal idx As Integer) As Integer
     Declare Function LB_MeasureCW Lib "LB_API.dll" (ByVal addr As Integer, ByRef power As Double) As Integer
+    Declare Function LB_MeasureCW_PF Lib "LB_API.dll" (ByVal addr As Integer, ByRef power As Double, ByRef passFail As Integer) As Integer
     Declare Function LB_MeasurePulse Lib "LB_API.dll" (ByVal addr As Integer, ByRef pulse As Double, ByRef peak As Double, ByRef average As Double, ByRef dutyCycle As Double) As Integer
+    Declare Function LB_MeasurePulse_PF Lib "LB_API.dll" (ByVal addr As Integer, ByRef pulse As Double, ByRef peak As Double, ByRef average As Double, ByRef dutyCycle As Double, ByRef passFail As Integer) As Integer
     Declare Function LB_MeasureBurst_DBM Lib "LB_API.dll" (ByVal addr As Integer, ByVal delay As Integer, ByVal time As Integer, ByVal externalTrigger As Boolean, ByRef peak As Double, ByRef average As Double, ByRef minimum As Double) As Integer
     Declare Function LB_SetFrequency Lib "LB_API.dll" (ByVal addr As Integer, ByVal frequency As Double) As Integer
     Declare Function LB_GetFrequency Lib "LB_API.dll" (ByVal addr As Integer, ByRef frequency As Double) As Integer
@@ -109,4 +111,23 @@ Module LB_API
     Declare Function LB_SetAntiAliasing Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
     Declare Function LB_GetAntiAliasing Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
 
+    'Limits
+    Declare Function LB_SetLimitEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As LIMIT_STATE) As Integer
+    Declare Function LB_GetLimitEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As LIMIT_STATE) As Integer
+    Declare Function LB_SetSingleSidedLimit Lib "LB_API.dll" (ByVal addr As Integer, ByVal limit As Double, ByVal rule As SINGLE_SIDED_RULE) As Integer
+    Declare Function LB_GetSingleSidedLimit Lib "LB_API.dll" (ByVal addr As Integer, ByRef limit As Double, ByRef rule As SINGLE_SIDED_RULE) As Integer
+    Declare Function LB_SetDoubleSidedLimit Lib "LB_API.dll" (ByVal addr As Integer, ByVal lower As Double, ByVal upper As Double, ByVal rule As DOUBLE_SIDED_RULE) As Integer
+    Declare Function LB_GetDoubleSidedLimit Lib "LB_API.dll" (ByVal addr As Integer, ByRef lower As Double, ByRef upper As Double, ByRef rule As DOUBLE_SIDED_RULE) As Integer
+
+    'Triggering
+    Declare Function LB_SetTTLTriggerInTimeOut Lib "LB_API.dll" (ByVal addr As Integer, ByVal timeOut As Integer) As Integer
+    Declare Function LB_GetTTLTriggerInTimeOut Lib "LB_API.dll" (ByVal addr As Integer, ByRef timeOut As Integer) As Integer
+    Declare Function LB_SetTTLTriggerInEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetTTLTriggerInEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_SetTTLTriggerInInverted Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetTTLTriggerInInverted Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_SetTTLTriggerOutEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetTTLTriggerOutEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_SetTTLTriggerOutInverted Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetTTLTriggerOutInverted Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
 End Module

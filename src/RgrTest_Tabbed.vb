@@ -1086,16 +1086,24 @@ Partial Public Class RgrTest_Tabbed
     Private Sub btnLB_MeasureCW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_MeasureCW.Click, tmrCW.Tick
         tmrCW.Enabled = cbLB_MeasureCW.Checked
         If sender Is tmrCW AndAlso Not tmrCW.Enabled Then Exit Sub
-        Dim power As Double
-        lblLB_MeasureCW.Text = Rslt(LB_MeasureCW(udAddress.Value, power), power.ToString("G6"))
+        Dim power As Double, passFail As Integer
+        If ckCWPF.Checked Then
+            lblLB_MeasureCW.Text = Rslt(LB_MeasureCW_PF(udAddress.Value, power, passFail), power.ToString("G6") & If(passFail <> 0, "  Pass", "  Fail"))
+        Else
+            lblLB_MeasureCW.Text = Rslt(LB_MeasureCW(udAddress.Value, power), power.ToString("G6"))
+        End If
     End Sub
 
     Private Sub btnLB_MeasurePulse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_MeasurePulse.Click, tmrPulse.Tick
         tmrPulse.Enabled = cbLB_MeasurePulse.Checked
         If sender Is tmrPulse AndAlso Not tmrPulse.Enabled Then Exit Sub
-        Dim pulse, peak, average, dutyCycle As Double
-        Dim rc As Integer = LB_MeasurePulse(udAddress.Value, pulse, peak, average, dutyCycle)
-        lblLB_MeasurePulse.Text = Rslt(rc, "Pulse: " & pulse.ToString("G6") & vbCrLf & "Peak: " & peak.ToString("G6") & vbCrLf & _
+        Dim pulse, peak, average, dutyCycle As Double, passFail, rc As Integer
+        If ckPulsePF.Checked Then
+            rc = LB_MeasurePulse_PF(udAddress.Value, pulse, peak, average, dutyCycle, passFail)
+        Else
+            rc = LB_MeasurePulse(udAddress.Value, pulse, peak, average, dutyCycle)
+        End If
+        lblLB_MeasurePulse.Text = Rslt(rc, "Pulse: " & pulse.ToString("G6") & If(ckPulsePF.Checked, If(passFail <> 0, "  Pass", "  Fail"), "") & vbCrLf & "Peak: " & peak.ToString("G6") & vbCrLf & _
             "Average: " & average.ToString("G6") & vbCrLf & "Duty Cycle: " & dutyCycle.ToString("G6") & " %")
     End Sub
 
@@ -1268,6 +1276,87 @@ Partial Public Class RgrTest_Tabbed
     Private Sub btnLB_GetAntiAliasing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetAntiAliasing.Click
         Dim st As STATE
         lblLB_GetAntiAliasing.Text = Rslt(LB_GetAntiAliasing(udAddress.Value, st), cboLB_SetAntiAliasing.Items(st))
+    End Sub
+
+
+    'Limits
+
+    Private Sub btnLB_SetLimitEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetLimitEnabled.Click
+        lblLB_SetLimitEnabled_Rslt.Text = Rslt(LB_SetLimitEnabled(udAddress.Value, cboLB_SetLimitEnabled_State.SelectedIndex))
+    End Sub
+
+    Private Sub btnLB_GetLimitEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetLimitEnabled.Click
+        Dim st As LIMIT_STATE
+        Dim rc As Integer = LB_GetLimitEnabled(udAddress.Value, st)
+        lblLB_GetLimitEnabled_State.Text = Rslt(rc, cboLB_SetLimitEnabled_State.Items(st))
+        lblLB_GetLimitEnabled_Rslt.Text = Rslt(rc)
+    End Sub
+
+    Private Sub btnSetSingleSidedLimit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetSingleSidedLimit.Click
+        lblSetSingleSidedLimit.Text = Rslt(LB_SetSingleSidedLimit(udAddress.Value, udSetSingleSidedLimit.Value, cboSetSingleSidedLimit_Rule.SelectedIndex))
+    End Sub
+
+    Private Sub btnLB_GetSingleSidedLimit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetSingleSidedLimit.Click
+        Dim limit As Double, rule As SINGLE_SIDED_RULE
+        Dim rc As Integer = LB_GetSingleSidedLimit(udAddress.Value, limit, rule)
+        lblGetSingleSidedLimit.Text = Rslt(rc, limit & " " & cboSetSingleSidedLimit_Rule.Items(rule))
+    End Sub
+
+    Private Sub btnSetDoubleSidedLimit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetDoubleSidedLimit.Click
+        lblLB_SetDoubleSidedLimit.Text = Rslt(LB_SetDoubleSidedLimit(udAddress.Value, udLB_SetDoubleSidedLimit_Lower.Value, udLB_SetDoubleSidedLimit_Upper.Value, cboLB_SetDoubleSidedLimit_Rule.SelectedIndex))
+    End Sub
+
+    Private Sub btnGetDoubleSidedLimit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetDoubleSidedLimit.Click
+        Dim lower, upper As Double, rule As DOUBLE_SIDED_RULE
+        Dim rc As Integer = LB_GetDoubleSidedLimit(udAddress.Value, lower, upper, rule)
+        lblGetDoubleSidedLimit.Text = Rslt(rc, lower & " to " & upper & vbCrLf & cboLB_SetDoubleSidedLimit_Rule.Items(rule))
+        lblGetDoubleSidedLimit_Rslt.Text = Rslt(rc)
+    End Sub
+
+    'Triggering
+    Private Sub btnSetTTLTriggerInTimeOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetTTLTriggerInTimeOut.Click
+        lblSetTTLTriggerInTimeOut.Text = Rslt(LB_SetTTLTriggerInTimeOut(udAddress.Value, udSetTTLTriggerInTimeOut.Value))
+    End Sub
+
+    Private Sub btnGetTTLTriggerInTimeOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetTTLTriggerInTimeOut.Click
+        Dim timeOut As Integer
+        lblGetTTLTriggerInTimeOut.Text = Rslt(LB_GetTTLTriggerInTimeOut(udAddress.Value, timeOut), timeOut)
+    End Sub
+
+    Private Sub btnSetTTLTriggerInEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetTTLTriggerInEnabled.Click
+        lblSetTTLTriggerInEnabled.Text = Rslt(LB_SetTTLTriggerInEnabled(udAddress.Value, cboSetTTLTriggerInEnabled.SelectedIndex))
+    End Sub
+
+    Private Sub btnGetTTLTriggerInEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetTTLTriggerInEnabled.Click
+        Dim st As STATE
+        lblGetTTLTriggerInEnabled.Text = Rslt(LB_GetTTLTriggerInEnabled(udAddress.Value, st), cboSetTTLTriggerInEnabled.Items(st))
+    End Sub
+
+    Private Sub btnSetTTLTriggerInInverted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetTTLTriggerInInverted.Click
+        lblSetTTLTriggerInInverted.Text = Rslt(LB_SetTTLTriggerInInverted(udAddress.Value, cboSetTTLTriggerInInverted.SelectedIndex))
+    End Sub
+
+    Private Sub btnGetTTLTriggerInInverted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetTTLTriggerInInverted.Click
+        Dim st As STATE
+        lblGetTTLTriggerInInverted.Text = Rslt(LB_GetTTLTriggerInInverted(udAddress.Value, st), cboSetTTLTriggerInInverted.Items(st))
+    End Sub
+
+    Private Sub btnSetTTLTriggerOutEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetTTLTriggerOutEnabled.Click
+        lblSetTTLTriggerOutEnabled.Text = Rslt(LB_SetTTLTriggerOutEnabled(udAddress.Value, cboSetTTLTriggerOutEnabled.SelectedIndex))
+    End Sub
+
+    Private Sub btnGetTTLTriggerOutEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetTTLTriggerOutEnabled.Click
+        Dim st As STATE
+        lblGetTTLTriggerOutEnabled.Text = Rslt(LB_GetTTLTriggerOutEnabled(udAddress.Value, st), cboSetTTLTriggerOutEnabled.Items(st))
+    End Sub
+
+    Private Sub btnSetTTLTriggerOutInverted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetTTLTriggerOutInverted.Click
+        lblSetTTLTriggerOutInverted.Text = Rslt(LB_SetTTLTriggerOutInverted(udAddress.Value, cboSetTTLTriggerOutInverted.SelectedIndex))
+    End Sub
+
+    Private Sub btnGetTTLTriggerOutInverted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetTTLTriggerOutInverted.Click
+        Dim st As STATE
+        lblGetTTLTriggerOutInverted.Text = Rslt(LB_GetTTLTriggerOutInverted(udAddress.Value, st), cboSetTTLTriggerOutInverted.Items(st))
     End Sub
 
 End Class

@@ -130,4 +130,24 @@ Module LB_API
     Declare Function LB_GetTTLTriggerOutEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
     Declare Function LB_SetTTLTriggerOutInverted Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
     Declare Function LB_GetTTLTriggerOutInverted Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    'Ext Avg & Max Hold
+    Declare Function LB_SetExtendedAveraging Lib "LB_API.dll" (ByVal addr As Integer, ByVal averages As Integer) As Integer
+    Declare Function LB_GetExtendedAveraging Lib "LB_API.dll" (ByVal addr As Integer, ByRef averages As Integer) As Integer
+    Declare Function LB_SetExtendedAveragingEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetExtendedAveragingEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_ResetExtendedAveraging Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+    Declare Function LB_SetMaxHoldEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByVal st As STATE) As Integer
+    Declare Function LB_GetMaxHoldEnabled Lib "LB_API.dll" (ByVal addr As Integer, ByRef st As STATE) As Integer
+    Declare Function LB_ResetMaxHold Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+
+    'Store, Recall & Misc
+    Declare Function LB_IsDeviceInUse_SN Lib "LB_API.dll" (ByVal serNo As String) As Integer
+    Declare Function LB_IsDeviceInUse_Addr Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+    Declare Function LB_Store Lib "LB_API.dll" (ByVal addr As Integer, ByVal reg As Integer) As Integer
+    Declare Function LB_Recall Lib "LB_API.dll" (ByVal addr As Integer, ByVal reg As Integer) As Integer
+    Declare Function LB_ResetRegStates Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+    Declare Function LB_ResetCurrentState Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+    Declare Function LB_WriteStateToINI Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+    Declare Function LB_ReadStateFromINI Lib "LB_API.dll" (ByVal addr As Integer) As Integer
+
 End Module

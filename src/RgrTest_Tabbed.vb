@@ -1359,4 +1359,75 @@ Partial Public Class RgrTest_Tabbed
         lblGetTTLTriggerOutInverted.Text = Rslt(LB_GetTTLTriggerOutInverted(udAddress.Value, st), cboSetTTLTriggerOutInverted.Items(st))
     End Sub
 
+
+    'Ext Avg & Max Hold
+
+    Private Sub btnLB_SetExtendedAveraging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetExtendedAveraging.Click
+        lblLB_SetExtendedAveraging.Text = Rslt(LB_SetExtendedAveraging(udAddress.Value, udLB_SetExtendedAveraging.Value))
+    End Sub
+
+    Private Sub btnLB_GetExtendedAveraging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetExtendedAveraging.Click
+        Dim averages As Integer
+        lblLB_GetExtendedAveraging.Text = Rslt(LB_GetExtendedAveraging(udAddress.Value, averages), averages)
+    End Sub
+
+    Private Sub btnLB_SetExtendedAveragingEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetExtendedAveragingEnabled.Click
+        lblLB_SetExtendedAveragingEnabled.Text = Rslt(LB_SetExtendedAveragingEnabled(udAddress.Value, cboLB_SetExtendedAveragingEnabled.SelectedIndex))
+    End Sub
+
+    Private Sub btnLB_GetExtendedAveragingEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetExtendedAveragingEnabled.Click
+        Dim st As STATE
+        lblLB_GetExtendedAveragingEnabled.Text = Rslt(LB_GetExtendedAveragingEnabled(udAddress.Value, st), cboLB_SetExtendedAveragingEnabled.Items(st))
+    End Sub
+
+    Private Sub btnLB_ResetExtendedAveraging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_ResetExtendedAveraging.Click
+        lblLB_ResetExtendedAveraging.Text = Rslt(LB_ResetExtendedAveraging(udAddress.Value))
+    End Sub
+
+    Private Sub btnLB_SetMaxHoldEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetMaxHoldEnabled.Click
+        lblLB_SetMaxHoldEnabled.Text = Rslt(LB_SetMaxHoldEnabled(udAddress.Value, cboLB_SetMaxHoldEnabled.SelectedIndex))
+    End Sub
+
+    Private Sub btnLB_GetMaxHoldEnabled_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetMaxHoldEnabled.Click
+        Dim st As STATE
+        lblLB_GetMaxHoldEnabled.Text = Rslt(LB_GetMaxHoldEnabled(udAddress.Value, st), cboLB_SetMaxHoldEnabled.Items(st))
+    End Sub
+
+    Private Sub btnLB_ResetMaxHold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_ResetMaxHold.Click
+        lblLB_ResetMaxHold.Text = Rslt(LB_ResetMaxHold(udAddress.Value))
+    End Sub
+
+    'Store, Recall & Misc
+    Private Sub btnLB_IsDeviceInUse_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_IsDeviceInUse_SN.Click
+        lblLB_IsDeviceInUse_SN.Text = YesNo(LB_IsDeviceInUse_SN(txtLB_IsDeviceInUse_SN.Text))
+    End Sub
+
+    Private Sub btnLB_IsDeviceInUse_Addr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_IsDeviceInUse_Addr.Click
+        lblLB_IsDeviceInUse_Addr.Text = YesNo(LB_IsDeviceInUse_Addr(udLB_IsDeviceInUse_Addr.Value))
+    End Sub
+
+    Private Sub btnLB_Store_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_Store.Click
+        lblLB_Store.Text = Rslt(LB_Store(udAddress.Value, udLB_Store.Value))
+    End Sub
+
+    Private Sub btnLB_Recall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_Recall.Click
+        lblLB_Recall.Text = Rslt(LB_Recall(udAddress.Value, udLB_Recall.Value))
+    End Sub
+
+    Private Sub btnLB_ResetRegStates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_ResetRegStates.Click
+        lblLB_ResetRegStates.Text = Rslt(LB_ResetRegStates(udAddress.Value))
+    End Sub
+
+    Private Sub btnLB_ResetCurrentState_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_ResetCurrentState.Click
+        lblLB_ResetCurrentState.Text = Rslt(LB_ResetCurrentState(udAddress.Value))
+    End Sub
+
+    Private Sub btnLB_WriteStateToINI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_WriteStateToINI.Click
+        lblLB_WriteStateToINI.Text = Rslt(LB_WriteStateToINI(udAddress.Value))
+    End Sub
+
+    Private Sub btnLB_ReadStateFromINI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_ReadStateFromINI.Click
+        lblLB_ReadStateFromINI.Text = Rslt(LB_ReadStateFromINI(udAddress.Value))
+    End Sub
+
 End Class

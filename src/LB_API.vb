@@ -150,4 +150,7 @@ Module LB_API
     Declare Function LB_WriteStateToINI Lib "LB_API.dll" (ByVal addr As Integer) As Integer
     Declare Function LB_ReadStateFromINI Lib "LB_API.dll" (ByVal addr As Integer) As Integer
 
+    'Path & Socket: Nothing for either takes the driver's default
+    Declare Function LB_StartSocket Lib "LB_API.dll" (ByVal path As String, ByVal socket As String) As Integer
+
 End Module

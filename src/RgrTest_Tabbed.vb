@@ -1430,4 +1430,10 @@ Partial Public Class RgrTest_Tabbed
         lblLB_ReadStateFromINI.Text = Rslt(LB_ReadStateFromINI(udAddress.Value))
     End Sub
 
+    'Path & Socket: with "Use Explicit Call" checked the driver is given the Path and the Socket typed, else it takes its defaults.
+    Private Sub btnStartSocket_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartSocket.Click
+        Dim rc As Integer = If(chkUseExplicit.Checked, LB_StartSocket(txtPath.Text, txtSocket.Text), LB_StartSocket(Nothing, Nothing))
+        MsgBox("LB_StartSocket: " & Rslt(rc))
+    End Sub
+
 End Class

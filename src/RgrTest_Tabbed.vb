@@ -947,12 +947,9 @@ Partial Public Class RgrTest_Tabbed
         udIndex.Value = field(0)
         udAddress.Value = field(1)
         txtSerNo.Text = field(2)
-        Dim options As New StringBuilder(256)
         lblCurrMN.Text = TextRslt(Function(model) LB_GetModelNumber_SN(txtSerNo.Text, model, model.Capacity))
         lstOptions.Items.Clear()
-        If LB_GetOptions_SN(txtSerNo.Text, options, options.Capacity) >= 0 Then
-            lstOptions.Items.AddRange(options.ToString.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries))
-        End If
+        lstOptions.Items.AddRange(TextRslt(Function(options) LB_GetOptions_SN(txtSerNo.Text, options, options.Capacity)).Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries))
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click

@@ -65,6 +65,19 @@ Public Class HarnessFixture
 
 End Class
 
+'The tests' base: the harness and its form.
+Public MustInherit Class HarnessTests
+
+    Protected ReadOnly H As HarnessFixture
+    Protected ReadOnly F As RgrTest_Tabbed
+
+    Protected Sub New(ByVal harness As HarnessFixture)
+        H = harness
+        F = harness.Form
+    End Sub
+
+End Class
+
 <CollectionDefinition("Harness")>
 Public Class HarnessCollection
     Implements ICollectionFixture(Of HarnessFixture)

@@ -1,12 +1,9 @@
 <Collection("Harness")>
 Public Class InitCWTests
-
-    Private ReadOnly H As HarnessFixture
-    Private ReadOnly F As RgrTest_Tabbed
+    Inherits HarnessTests
 
     Public Sub New(ByVal harness As HarnessFixture)
-        H = harness
-        F = harness.Form
+        MyBase.New(harness)
     End Sub
 
     Private Function MeasureCW(ByVal addr As Integer) As String

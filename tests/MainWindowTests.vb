@@ -1,10 +1,9 @@
 <Collection("Harness")>
 Public Class MainWindowTests
-
-    Private ReadOnly H As HarnessFixture
+    Inherits HarnessTests
 
     Public Sub New(ByVal harness As HarnessFixture)
-        H = harness
+        MyBase.New(harness)
     End Sub
 
     <Fact>

@@ -1,12 +1,9 @@
 <Collection("Harness")>
 Public Class MeasCriteriaTests
-
-    Private ReadOnly H As HarnessFixture
-    Private ReadOnly F As RgrTest_Tabbed
+    Inherits HarnessTests
 
     Public Sub New(ByVal harness As HarnessFixture)
-        H = harness
-        F = harness.Form
+        MyBase.New(harness)
     End Sub
 
     'Sets a setting through its combo (the item's index) on the sensor at the address; gives the Set's answer.

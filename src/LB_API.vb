@@ -151,6 +151,6 @@ Module LB_API
     Declare Function LB_ReadStateFromINI Lib "LB_API.dll" (ByVal addr As Integer) As Integer
 
     'Path & Socket: Nothing for either takes the driver's default
-    Declare Function LB_StartSocket Lib "LB_API.dll" (ByVal path As String, ByVal socket As String) As Integer
+    Declare Function LB_StartSocket Lib "LB_API.dll" (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal path As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal socket As String) As Integer
 
 End Module

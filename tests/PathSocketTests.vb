@@ -6,9 +6,10 @@ Public Class PathSocketTests
         MyBase.New(harness)
     End Sub
 
+    'Clicks Start Socket with "Use Explicit Call" checked and the socket given, or unchecked where it is Nothing.
     Private Function StartSocket(ByVal socket As String) As String
         Return H.Answer(F.btnStartSocket, Nothing, Sub()
-                                                       F.chkUseExplicit.Checked = True
+                                                       F.chkUseExplicit.Checked = socket IsNot Nothing
                                                        F.txtPath.Text = IO.Path.GetTempPath()
                                                        F.txtSocket.Text = socket
                                                    End Sub)
@@ -21,6 +22,16 @@ Public Class PathSocketTests
         Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
         probe.Stop()
         Assert.Equal("LB_StartSocket: 0", StartSocket(port.ToString))
+        AssertListens(port)
+    End Sub
+
+    <Fact>
+    Public Sub StartsTheDriversDefaultSocketWithoutAnExplicitCall()
+        Assert.Equal("LB_StartSocket: 0", StartSocket(Nothing))
+        AssertListens(5510) 'the stand-in's default port
+    End Sub
+
+    Private Shared Sub AssertListens(ByVal port As Integer)
         Using client As New Net.Sockets.TcpClient()
             client.Connect(Net.IPAddress.Loopback, port)
             Assert.True(client.Connected)

@@ -1175,7 +1175,7 @@ Partial Public Class RgrTest_Tabbed
         End If
         Dim pairs As New List(Of String)
         For i As Integer = 0 To count - 1
-            pairs.Add(frequencies(i) & ", " & corrections(i))
+            pairs.Add(String.Format(Globalization.CultureInfo.InvariantCulture, "{0}, {1}", frequencies(i), corrections(i)))
         Next
         Dim table As String = InputBox("Frequency (Hz), correction (dB); ...", "LB_Get(Set)Response", String.Join("; ", pairs))
         If table = "" Then Exit Sub
@@ -1197,7 +1197,7 @@ Partial Public Class RgrTest_Tabbed
             lblLB_SetPulseReference.Text = Rslt(rc)
             Exit Sub
         End If
-        Dim levels As String = InputBox("Lower, middle, upper (%)", "LB_Get(Set)PulseReference", lower & ", " & middle & ", " & upper)
+        Dim levels As String = InputBox("Lower, middle, upper (%)", "LB_Get(Set)PulseReference", String.Format(Globalization.CultureInfo.InvariantCulture, "{0}, {1}, {2}", lower, middle, upper))
         If levels = "" Then Exit Sub
         Dim level() As String = (levels & ",,").Split(","c)
         lblLB_SetPulseReference.Text = Rslt(LB_SetPulseReference(udAddress.Value, Val(level(0)), Val(level(1)), Val(level(2))))

@@ -63,6 +63,17 @@ Public Class HarnessFixture
         Return shown
     End Function
 
+    'Does the work in the culture named: each call that Ui hands the form's thread runs in the caller's culture.
+    Friend Sub InCulture(ByVal name As String, ByVal work As Action)
+        Dim own As Globalization.CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            work()
+        Finally
+            Thread.CurrentThread.CurrentCulture = own
+        End Try
+    End Sub
+
 End Class
 
 'The tests' base: the harness and its form.

@@ -58,6 +58,11 @@ Public Class MeasCriteriaTests
         SetState(1, F.btnLB_SetResponseEnabled, F.cboLB_SetResponseEnabled, F.lblLB_SetResponseEnabled, 1)
         Assert.Equal("-8", MeasureCW(0))
         SetState(1, F.btnLB_SetResponseEnabled, F.cboLB_SetResponseEnabled, F.lblLB_SetResponseEnabled, 0)
+        'In a culture that writes a decimal comma, the box still shows the table as OK reads it back.
+        H.InCulture("de-DE", Sub()
+                                 H.Answer(F.btnLB_SetResponse, "1000000000, 0.5")
+                                 Assert.Equal("1000000000, 0.5", H.Answer(F.btnLB_SetResponse, Nothing))
+                             End Sub)
     End Sub
 
     <Fact>
@@ -67,6 +72,10 @@ Public Class MeasCriteriaTests
         Assert.Equal("20, 50, 80", H.Answer(F.btnLB_SetPulseReference, "60, 50, 80"))
         Assert.Equal("Failed (-2)", H.Ui(Function() F.lblLB_SetPulseReference.Text))
         Assert.Equal("20, 50, 80", H.Answer(F.btnLB_SetPulseReference, Nothing))
+        H.InCulture("de-DE", Sub()
+                                 H.Answer(F.btnLB_SetPulseReference, "12.5, 50, 87.5")
+                                 Assert.Equal("12.5, 50, 87.5", H.Answer(F.btnLB_SetPulseReference, Nothing))
+                             End Sub)
     End Sub
 
     <Fact>

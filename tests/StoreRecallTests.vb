@@ -6,6 +6,10 @@ Public Class StoreRecallTests
         MyBase.New(harness)
     End Sub
 
+    'The C library's locale of the process, which a host may set to one that writes a decimal comma.
+    Private Declare Function setlocale Lib "libc.so.6" (ByVal category As Integer, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal locale As String) As IntPtr
+    Private Const LC_NUMERIC As Integer = 1
+
     Private Function SetOffset(ByVal offset As Decimal) As String
         Return H.Press(F.btnLB_SetOffset, F.lblLB_SetOffset, Sub()
                                                                  F.udAddress.Value = 2
@@ -81,11 +85,21 @@ Public Class StoreRecallTests
                                                                                                                           F.txtLB_SetFrequency.Text = hz
                                                                                                                       End Sub)
         setFrequency("3e9")
-        Assert.Equal("0", H.Press(F.btnLB_WriteStateToINI, F.lblLB_WriteStateToINI))
+        SetOffset(3.5D)
+        'Written while the process's C locale writes a decimal comma, the file still reads back 3.5 in another.
+        Dim own As String = Runtime.InteropServices.Marshal.PtrToStringAnsi(setlocale(LC_NUMERIC, Nothing))
+        Assert.NotEqual(IntPtr.Zero, setlocale(LC_NUMERIC, "de_DE.UTF-8"))
+        Try
+            Assert.Equal("0", H.Press(F.btnLB_WriteStateToINI, F.lblLB_WriteStateToINI))
+        Finally
+            setlocale(LC_NUMERIC, own)
+        End Try
         setFrequency("1e6")
+        SetOffset(7D)
         Assert.Equal("0", H.Press(F.btnLB_ReadStateFromINI, F.lblLB_ReadStateFromINI))
         H.Press(F.btnLB_GetFrequency, F.lblLB_GetFrequency)
         Assert.Equal("3000000000", H.Ui(Function() F.txtLB_GetFrequency.Text))
+        Assert.Equal("3.5", H.Press(F.btnLB_GetOffset, F.lblLB_GetOffset))
         Assert.Equal("Failed (-6)", H.Press(F.btnLB_ReadStateFromINI, F.lblLB_ReadStateFromINI, Sub() F.udAddress.Value = 3))
     End Sub
 

@@ -4,6 +4,7 @@
    its readings from the sensor's input power and those settings. Only the functions the harness calls.
    Every function returns a code: 0 or more is success, a negative code a failure. */
 #include <arpa/inet.h>
+#include <locale.h>
 #include <math.h>
 #include <netinet/in.h>
 #include <stddef.h>
@@ -53,10 +54,19 @@ typedef struct {
 static Sensor sensors[MAX_SENSORS];
 static int sensor_count = -1;
 
+/* The sensors file and the INI files hold numbers with a decimal point, whatever the locale the harness runs
+   in: they are read and written in the C locale. Gives the thread's locale before, for uselocale to restore. */
+static locale_t use_c_locale(void) {
+    static locale_t c;
+    if (!c) c = newlocale(LC_ALL_MASK, "C", (locale_t)0);
+    return uselocale(c);
+}
+
 static void load_sensors(void) {
     const char *path = getenv("LB_SENSORS");
     FILE *f = path ? fopen(path, "r") : NULL;
     char line[512];
+    locale_t host = use_c_locale();
     sensor_count = 0;
     while (f && sensor_count < MAX_SENSORS && fgets(line, sizeof line, f)) {
         Sensor *s = &sensors[sensor_count];
@@ -69,6 +79,7 @@ static void load_sensors(void) {
         sensor_count++;
     }
     if (f) fclose(f);
+    uselocale(host);
 }
 
 static int count(void) {
@@ -488,6 +499,7 @@ int LB_WriteStateToINI(int address) {
     ini_name(s, name);
     FILE *f = fopen(name, "w");
     if (!f) return LB_FILE_ERROR;
+    locale_t host = use_c_locale();
     fprintf(f, "[%s]\n", s->serial);
     for (size_t i = 0; i < sizeof keys / sizeof keys[0]; i++)
         fprintf(f, "%s=%.17g\n", keys[i].key, FIELD(&s->current, i));
@@ -495,6 +507,7 @@ int LB_WriteStateToINI(int address) {
     for (int i = 0; i < s->current.response_count; i++)
         fprintf(f, "%s%.17g,%.17g", i ? ";" : "", s->current.response_freq[i], s->current.response_db[i]);
     fprintf(f, "\n");
+    uselocale(host);
     return fclose(f) == 0 ? LB_OK : LB_FILE_ERROR;
 }
 
@@ -505,6 +518,7 @@ int LB_ReadStateFromINI(int address) {
     ini_name(s, name);
     FILE *f = fopen(name, "r");
     if (!f) return LB_FILE_ERROR;
+    locale_t host = use_c_locale();
     Settings c = defaults;
     while (fgets(line, sizeof line, f)) {
         if (!(value = strchr(line, '='))) continue;
@@ -518,6 +532,7 @@ int LB_ReadStateFromINI(int address) {
             c.response_count++;
     }
     fclose(f);
+    uselocale(host);
     s->current = c;
     return LB_OK;
 }

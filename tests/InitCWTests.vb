@@ -10,7 +10,7 @@ Public Class InitCWTests
         Return H.Press(F.btnLB_MeasureCW, F.lblLB_MeasureCW, Sub() F.udAddress.Value = addr)
     End Function
 
-    Private Sub SetUnits(ByVal addr As Integer, ByVal units As Integer)
+    Private Sub SetUnits(ByVal addr As Integer, ByVal units As MEAS_UNITS)
         H.Press(F.btnLB_SetMeasurementPowerUnits, F.lblLB_SetMeasurementPowerUnits, Sub()
                                                                                           F.udAddress.Value = addr
                                                                                           F.cboLB_SetMeasurementPowerUnits.SelectedIndex = units
@@ -34,11 +34,11 @@ Public Class InitCWTests
     <Fact>
     Public Sub MeasuresCWInTheUnitsSet()
         H.Press(F.btnLB_InitializeSensor_Addr, F.lblLB_InitializeSensor_Addr, Sub() F.udAddress.Value = 1)
-        SetUnits(1, 0)
+        SetUnits(1, MEAS_UNITS.DBM)
         Assert.Equal("-10", MeasureCW(1))
-        SetUnits(1, 6)
+        SetUnits(1, MEAS_UNITS.W)
         Assert.Equal("0.0001", MeasureCW(1))
-        SetUnits(1, 0)
+        SetUnits(1, MEAS_UNITS.DBM)
     End Sub
 
     <Fact>
@@ -51,10 +51,10 @@ Public Class InitCWTests
     <Fact>
     Public Sub ContKeepsMeasuringUntilUnchecked()
         H.Press(F.btnLB_InitializeSensor_Addr, F.lblLB_InitializeSensor_Addr, Sub() F.udAddress.Value = 1)
-        SetUnits(1, 0)
+        SetUnits(1, MEAS_UNITS.DBM)
         H.Press(F.btnLB_MeasureCW, F.lblLB_MeasureCW, Sub() F.cbLB_MeasureCW.Checked = True)
         H.Press(F.btnLB_MeasurePulse, F.lblLB_MeasurePulse, Sub() F.cbLB_MeasurePulse.Checked = True)
-        SetUnits(1, 1)
+        SetUnits(1, MEAS_UNITS.DBW)
         Thread.Sleep(700)
         Assert.Equal("-40", H.Ui(Function() F.lblLB_MeasureCW.Text))
         Assert.StartsWith("Pulse: -40", H.Ui(Function() F.lblLB_MeasurePulse.Text))
@@ -63,7 +63,7 @@ Public Class InitCWTests
                  F.cbLB_MeasurePulse.Checked = False
              End Sub)
         Thread.Sleep(400)
-        SetUnits(1, 0)
+        SetUnits(1, MEAS_UNITS.DBM)
         Thread.Sleep(700)
         Assert.Equal("-40", H.Ui(Function() F.lblLB_MeasureCW.Text))
         Assert.StartsWith("Pulse: -40", H.Ui(Function() F.lblLB_MeasurePulse.Text))
@@ -103,10 +103,10 @@ Public Class InitCWTests
 
     <Fact>
     Public Sub ReadsBackThePowerUnitsByTheirName()
-        SetUnits(2, 6)
+        SetUnits(2, MEAS_UNITS.W)
         Assert.Equal("0", H.Ui(Function() F.lblLB_SetMeasurementPowerUnits.Text))
         Assert.Equal("W = 6", H.Press(F.btnLB_GetMeasurementPowerUnits, F.lblLB_GetMeasurementPowerUnits))
-        SetUnits(2, 0)
+        SetUnits(2, MEAS_UNITS.DBM)
     End Sub
 
 End Class

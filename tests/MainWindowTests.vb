@@ -8,20 +8,20 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub StartsWithTitleAndEightTabs()
-        Dim tabs As String = H.Ui(Function() H.Form.Text & ": " & String.Join(" | ", H.Form.tabMain.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text)))
+        Dim tabs As String = H.Ui(Function() F.Text & ": " & String.Join(" | ", F.tabMain.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text)))
         Assert.Equal("Power Meter Test Harness VB.NET: Path & Socket | Index && Address Functions | Init, CW && Pulse Mod | Meas Criteria & Offsets | Limits | Triggering | Ext Avg & Max Hold | Store, Recall & Misc", tabs)
     End Sub
 
     <Fact>
     Public Sub CountsTheSensors()
-        Assert.Equal("6", H.Press(H.Form.btnLB_SensorCount, H.Form.lblLB_SensorCount))
+        Assert.Equal("6", H.Press(F.btnLB_SensorCount, F.lblLB_SensorCount))
     End Sub
 
     <Fact>
     Public Sub ListsIndexAddressAndSerialNumberInColumns()
         Dim rows As String() = H.Ui(Function()
-                                        H.Form.btnLB_SensorList.PerformClick()
-                                        Return H.Form.lstLB_SensorList.Items.Cast(Of String)().ToArray()
+                                        F.btnLB_SensorList.PerformClick()
+                                        Return F.lstLB_SensorList.Items.Cast(Of String)().ToArray()
                                     End Function)
         Assert.Equal({"1      1        500001", "2      2        500002", "3      3        500003", "4      4        500004", "5      5        500005", "6      6        500006"}, rows)
     End Sub
@@ -29,13 +29,12 @@ Public Class MainWindowTests
     'Selects a row of the sensor list with auto fill checked or not; gives what the Current Device group shows.
     Private Function SelectRow(ByVal row As Integer, ByVal autoFill As Boolean) As String
         Return H.Ui(Function()
-                        Dim f As RgrTest_Tabbed = H.Form
-                        f.btnLB_SensorList.PerformClick()
-                        f.btnClear.PerformClick()
-                        f.chkAutoFill.Checked = autoFill
-                        f.lstLB_SensorList.SelectedIndex = row
-                        f.chkAutoFill.Checked = True
-                        Return String.Join(" ", f.txtSerNo.Text, f.udIndex.Value, f.udAddress.Value, f.lblCurrMN.Text, String.Join(",", f.lstOptions.Items.Cast(Of String)()))
+                        F.btnLB_SensorList.PerformClick()
+                        F.btnClear.PerformClick()
+                        F.chkAutoFill.Checked = autoFill
+                        F.lstLB_SensorList.SelectedIndex = row
+                        F.chkAutoFill.Checked = True
+                        Return String.Join(" ", F.txtSerNo.Text, F.udIndex.Value, F.udAddress.Value, F.lblCurrMN.Text, String.Join(",", F.lstOptions.Items.Cast(Of String)()))
                     End Function)
     End Function
 
@@ -50,8 +49,8 @@ Public Class MainWindowTests
     Public Sub ClearEmptiesTheCurrentDevice()
         SelectRow(1, True)
         Dim group As String = H.Ui(Function()
-                                       H.Form.btnClear.PerformClick()
-                                       Return String.Join(" ", H.Form.txtSerNo.Text, H.Form.udIndex.Value, H.Form.udAddress.Value, H.Form.lblCurrMN.Text, H.Form.lstOptions.Items.Count)
+                                       F.btnClear.PerformClick()
+                                       Return String.Join(" ", F.txtSerNo.Text, F.udIndex.Value, F.udAddress.Value, F.lblCurrMN.Text, F.lstOptions.Items.Count)
                                    End Function)
         Assert.Equal(" -1 -1 - 0", group)
     End Sub

@@ -31,7 +31,7 @@ Public Class StoreRecallTests
                                                                                                    F.udLB_SetExtendedAveraging.Value = 64
                                                                                                End Sub))
         Assert.Equal("64", H.Press(F.btnLB_GetExtendedAveraging, F.lblLB_GetExtendedAveraging))
-        Assert.Equal("0", H.Press(F.btnLB_SetExtendedAveragingEnabled, F.lblLB_SetExtendedAveragingEnabled, Sub() F.cboLB_SetExtendedAveragingEnabled.SelectedIndex = 1))
+        Assert.Equal("0", H.Press(F.btnLB_SetExtendedAveragingEnabled, F.lblLB_SetExtendedAveragingEnabled, Sub() F.cboLB_SetExtendedAveragingEnabled.SelectedIndex = STATE.ST_ON))
         Assert.Equal("ST_ON", H.Press(F.btnLB_GetExtendedAveragingEnabled, F.lblLB_GetExtendedAveragingEnabled))
         Assert.Equal("0", H.Press(F.btnLB_ResetExtendedAveraging, F.lblLB_ResetExtendedAveraging))
         Assert.Equal("Failed (-1)", H.Press(F.btnLB_ResetExtendedAveraging, F.lblLB_ResetExtendedAveraging, Sub() F.udAddress.Value = 42))
@@ -41,7 +41,7 @@ Public Class StoreRecallTests
     Public Sub MaxHoldReadsBackAndResets()
         Assert.Equal("0", H.Press(F.btnLB_SetMaxHoldEnabled, F.lblLB_SetMaxHoldEnabled, Sub()
                                                                                              F.udAddress.Value = 2
-                                                                                             F.cboLB_SetMaxHoldEnabled.SelectedIndex = 1
+                                                                                             F.cboLB_SetMaxHoldEnabled.SelectedIndex = STATE.ST_ON
                                                                                          End Sub))
         Assert.Equal("ST_ON", H.Press(F.btnLB_GetMaxHoldEnabled, F.lblLB_GetMaxHoldEnabled))
         Assert.Equal("0", H.Press(F.btnLB_ResetMaxHold, F.lblLB_ResetMaxHold))
